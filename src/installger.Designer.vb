@@ -96,6 +96,7 @@ Partial Class installger
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         '
         'Label1
         '
