@@ -35,11 +35,11 @@ Public Class InstallgerTests
         Next
         Assert.Equal(84, form.ProgressBar1.Value)
 
-        Dim boxes = New List(Of String)
+        Dim boxes = 0
         Dim closer = New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "Error").ToList()
-                                        boxes.Add(box.Text)
+                                        boxes += 1
                                         box.Close()
                                     Next
                                 End Sub
@@ -47,7 +47,7 @@ Public Class InstallgerTests
         tick.Invoke(form.Timer1, {EventArgs.Empty})
         tick.Invoke(form.Timer1, {EventArgs.Empty})
         closer.Dispose()
-        Assert.Equal(1, boxes.Count)
+        Assert.Equal(1, boxes)
         Assert.False(form.Visible)
     End Sub
 
