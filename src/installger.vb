@@ -6,7 +6,7 @@ Public Class installger
         ' Value rises by exactly 1 per tick, so it equals 85 only once and the message never
         ' repeats.
         If ProgressBar1.Value = 85 Then
-            MessageBox.Show("Fatal Error", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Fatal Error", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Hide()
         End If
 
